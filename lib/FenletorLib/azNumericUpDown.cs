@@ -1,0 +1,8 @@
+using System.Windows.Forms;
+
+namespace FenletorLib
+{
+    public class azNumericUpDown : NumericUpDown
+    {
+    }
+}
