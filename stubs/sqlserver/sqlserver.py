@@ -199,6 +199,10 @@ class Reader:
             sign = self.u8()
             number = decimal.Decimal(int.from_bytes(self.take(n - 1), "little")).scaleb(-scale)
             return number if sign else -number
+        if kind in (0x63, 0x23):  # NTEXT and TEXT: a 4-byte length, a collation, then a 4-byte length and the text
+            self.take(4 + 5)
+            n = self.u32()
+            return None if n == 0xFFFFFFFF else self.take(n).decode("utf-16-le" if kind == 0x63 else "latin-1")
         if kind in (0xE7, 0xEF, 0xA7, 0xAF, 0xA5, 0xAD):
             size = self.u16()
             if kind in (0xE7, 0xEF, 0xA7, 0xAF):
@@ -326,7 +330,10 @@ class Session(socketserver.BaseRequestHandler):
             reader.skip_all_headers()
             return self.batch(payload[reader.pos:].decode("utf-16-le"))
         if kind == 0x03:
-            return self.rpc(payload)
+            try:
+                return self.rpc(payload)
+            except SqlError as e:
+                return message(0xAA, e.number, str(e), e.severity) + self.end_proc(b"", DONE_ERROR)
         if kind == 0x0E:
             return self.transaction_request(payload)
         if kind == 0x06:
