@@ -9,7 +9,11 @@ dotnet build AccWin.sln -nologo -v q
 work=$(mktemp -d)
 trap 'kill $(jobs -p) 2>/dev/null; rm -rf "$work"' EXIT
 python3 stubs/sqlserver/sqlserver.py --data "$work/sqlserver" &
-for _ in $(seq 50); do (exec 3<>/dev/tcp/127.0.0.1/1433) 2>/dev/null && break; sleep 0.2; done
+python3 stubs/smsir/smsir.py --key TEST-KEY --credit 1000 &
+python3 stubs/bandar/bandar.py --user 1234 --auth TEST-AUTH --web-user web --web-pass secret &
+for port in 1433 8091 8092; do
+  for _ in $(seq 50); do (exec 3<>"/dev/tcp/127.0.0.1/$port") 2>/dev/null && break; sleep 0.2; done
+done
 runner=$(find "${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3" -name xunit.console.exe -path '*net452*')
 log=$(mktemp)
 status=0

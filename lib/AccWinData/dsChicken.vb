@@ -45,11 +45,7 @@ Partial Public Class dsChicken
 
         Public Sub New()
             MyBase.New("Chicken")
-            For Each definition As String In ColumnList.Split(","c)
-                Dim parts = definition.Trim().Split(" "c)
-                Dim column = Me.Columns.Add(parts(0), Type.GetType("System." & parts(1).TrimEnd("?"c)))
-                column.AllowDBNull = parts(1).EndsWith("?")
-            Next
+            AddColumns(Me, ColumnList)
             Me.Columns("ID").AutoIncrement = True
             Me.Columns("ID").AutoIncrementSeed = -1
             Me.Columns("ID").AutoIncrementStep = -1

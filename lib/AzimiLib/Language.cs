@@ -1,3 +1,4 @@
+using System.Text;
 using System.Windows.Forms;
 
 namespace AzimiLib
@@ -28,6 +29,26 @@ namespace AzimiLib
                     }
                 }
             }
+        }
+    
+        /// <summary>
+        /// Persian (۰ to ۹) and Arabic-Indic (٠ to ٩) digits become 0 to 9; the rest stays as it is.
+        /// </summary>
+        public static string ReversNumFromStandardText(string text)
+        {
+            if (text == null)
+                return null;
+            var result = new StringBuilder(text.Length);
+            foreach (char ch in text)
+            {
+                if (ch >= '\u06F0' && ch <= '\u06F9')
+                    result.Append((char)('0' + ch - '\u06F0'));
+                else if (ch >= '\u0660' && ch <= '\u0669')
+                    result.Append((char)('0' + ch - '\u0660'));
+                else
+                    result.Append(ch);
+            }
+            return result.ToString();
         }
     }
 }

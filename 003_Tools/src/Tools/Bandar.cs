@@ -113,7 +113,7 @@ namespace Tools
             try
             {
                 HttpClient ht = new HttpClient();
-                var req = new HttpRequestMessage(HttpMethod.Get, "https://pishrodarya.ir/services/AddressService/api/Address/read/" + GoodID + "?fromDate=1400/01/01&toDate=1400/01/01");
+                var req = new HttpRequestMessage(HttpMethod.Get, settingTools.Settings.Default.BandarAddress + "/services/AddressService/api/Address/read/" + GoodID + "?fromDate=1400/01/01&toDate=1400/01/01");
                 req.Headers.Add("accept", "text/plain");
                 req.Headers.Add("AuthUser", AuthUser);
                 req.Headers.Add("AuthenticationX365", Authentication);
@@ -142,7 +142,7 @@ namespace Tools
                 HttpClient ht = new HttpClient();
                 // The dates are inserted into the query as given, so they must already be in the
                 // form the service accepts.
-                var req = new HttpRequestMessage(HttpMethod.Get, "https://pishrodarya.ir/services/AddressService/api/Address/read/" + GoodID + "?fromDate=" + fromDate + "&toDate=" + toDate);
+                var req = new HttpRequestMessage(HttpMethod.Get, settingTools.Settings.Default.BandarAddress + "/services/AddressService/api/Address/read/" + GoodID + "?fromDate=" + fromDate + "&toDate=" + toDate);
                 req.Headers.Add("accept", "text/plain");
                 req.Headers.Add("AuthUser", AuthUser);
                 req.Headers.Add("AuthenticationX365", Authentication);
@@ -236,7 +236,7 @@ namespace Tools
 
                 i.Append("\r\n]");
                 HttpClient ht = new HttpClient();
-                var req = new HttpRequestMessage(HttpMethod.Post, "https://pishrodarya.ir/services/AddressService/api/Address/add");
+                var req = new HttpRequestMessage(HttpMethod.Post, settingTools.Settings.Default.BandarAddress + "/services/AddressService/api/Address/add");
                 req.Headers.Add("accept", "text/plain");
                 req.Headers.Add("AuthUser", AuthUser);
                 req.Headers.Add("AuthenticationX365", Authentication);
@@ -311,7 +311,7 @@ namespace Tools
 
                 i.Append("\r\n]");
                 HttpClient ht = new HttpClient();
-                var req = new HttpRequestMessage(HttpMethod.Post, "https://pishrodarya.ir/services/AddressService/api/Address/add");
+                var req = new HttpRequestMessage(HttpMethod.Post, settingTools.Settings.Default.BandarAddress + "/services/AddressService/api/Address/add");
                 req.Headers.Add("accept", "text/plain");
                 req.Headers.Add("AuthUser", AuthUser);
                 req.Headers.Add("AuthenticationX365", Authentication);
@@ -350,7 +350,7 @@ namespace Tools
                 i.Append("\r\n]");
 
                 HttpClient ht = new HttpClient();
-                var req = new HttpRequestMessage(HttpMethod.Post, "https://pishrodarya.ir/services/AddressService/api/Address/delete");
+                var req = new HttpRequestMessage(HttpMethod.Post, settingTools.Settings.Default.BandarAddress + "/services/AddressService/api/Address/delete");
                 req.Headers.Add("accept", "text/plain");
                 req.Headers.Add("AuthUser", AuthUser);
                 req.Headers.Add("AuthenticationX365", Authentication);
@@ -378,7 +378,7 @@ namespace Tools
 
                 // Reports use a different path and also need the web user headers; WebUserPass is
                 // sent Base64-encoded.
-                var req = new HttpRequestMessage(HttpMethod.Post, "https://pishrodarya.ir/" + "WorknetWebSite/service/api/Report/thirdparty");
+                var req = new HttpRequestMessage(HttpMethod.Post, settingTools.Settings.Default.BandarAddress + "/" + "WorknetWebSite/service/api/Report/thirdparty");
 
                 req.Headers.Add("accept", "text/plain");
                 req.Headers.Add("AuthUser", AuthUser);

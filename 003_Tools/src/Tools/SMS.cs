@@ -142,7 +142,7 @@ namespace Tools
             try
             {
                 var client = new HttpClient();
-                var request = new HttpRequestMessage(HttpMethod.Get, "https://api.sms.ir/v1/line");
+                var request = new HttpRequestMessage(HttpMethod.Get, settingTools.Settings.Default.SmsApiAddress + "/v1/line");
                 request.Headers.Add("X-API-KEY", APIKey);
                 var response = client.SendAsync(request).GetAwaiter().GetResult();
                 string Res = response.Content.ReadAsStringAsync().GetAwaiter().GetResult();
@@ -165,7 +165,7 @@ namespace Tools
             try
             {
                 var client = new HttpClient();
-                var request = new HttpRequestMessage(HttpMethod.Post, "https://api.sms.ir/v1/send/bulk");
+                var request = new HttpRequestMessage(HttpMethod.Post, settingTools.Settings.Default.SmsApiAddress + "/v1/send/bulk");
                 request.Headers.Add("X-API-KEY", APIKey);
                 // ساخت رشته شماره های تلفن به فرمت خواستنی 
                 string MobileStr = string.Empty;
@@ -209,7 +209,7 @@ namespace Tools
             try
             {
                 var client = new HttpClient();
-                var request = new HttpRequestMessage(HttpMethod.Get, "https://api.sms.ir/v1/credit");
+                var request = new HttpRequestMessage(HttpMethod.Get, settingTools.Settings.Default.SmsApiAddress + "/v1/credit");
                 request.Headers.Add("X-API-KEY", APIKey);
                 var response = client.SendAsync(request).GetAwaiter().GetResult();
                 string Res = response.Content.ReadAsStringAsync().GetAwaiter().GetResult();
