@@ -15,6 +15,8 @@ namespace ToolsExample
     ///   bandar send-factor GOID USER AUTH COCODE HAMLCODE YEAR ID NAME ADDRESS WEIGHT
     ///   bandar delete GOID USER AUTH COCODE HAMLCODE HAVCODE
     ///   bandar report WEBUSER WEBPASS USER AUTH COCODE REPORT FROM TO
+    ///   form NAME:MOBILE:VALUE1:VALUE2...   (FrmSendSMS with these recipients, all checked;
+    ///                                        the key and line are the settings SmsApiKey and SmsLineNumber)
     /// </summary>
     static class Program
     {
@@ -22,6 +24,14 @@ namespace ToolsExample
         static void Main(string[] args)
         {
             string result;
+            if (args[0] == "form")
+            {
+                var form = new FrmSendSMS();
+                foreach (var recipient in args.Skip(1))
+                    form.dsTemp.Recipients.Rows.Add(new object[] { true }.Concat(recipient.Split(':')).ToArray());
+                form.ShowDialog();
+                return;
+            }
             var sms = new SMS();
             switch (args[0] + " " + args[1])
             {

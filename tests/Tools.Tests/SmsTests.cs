@@ -1,5 +1,4 @@
 using System;
-using System.Net;
 using System.Reflection;
 using System.Text.RegularExpressions;
 using Xunit;
@@ -42,8 +41,7 @@ namespace Tools.Tests
             var mobiles = new[] { "0912" + Guid.NewGuid().ToString("N").Substring(0, 7), "09350000000" };
             Assert.Equal(2, sms.SendMessage(Key, mobiles, DateTime.Now, Line, text, out result));
             Assert.Equal("وضعیت:1\r\nموفق", result);
-            var sent = new WebClient { Encoding = System.Text.Encoding.UTF8 }.DownloadString("http://127.0.0.1:8091/v1/sent");
-            Assert.Contains("\"mobile\":\"" + mobiles[0] + "\",\"text\":" + Newtonsoft.Json.JsonConvert.ToString(text), sent);
+            Assert.Contains("\"mobile\":\"" + mobiles[0] + "\",\"text\":" + Newtonsoft.Json.JsonConvert.ToString(text), StandIns.SentMessages());
         }
 
         [Fact]

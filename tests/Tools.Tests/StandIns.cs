@@ -10,11 +10,19 @@ namespace Tools.Tests
     {
         public const string SmsKey = "TEST-KEY";
 
+        /// <summary>The messages that the SMS.ir stand-in has sent, as its JSON.</summary>
+        public static string SentMessages()
+        {
+            return new System.Net.WebClient { Encoding = System.Text.Encoding.UTF8 }.DownloadString("http://127.0.0.1:8091/v1/sent");
+        }
+
         public static void Use()
         {
             var settings = (ApplicationSettingsBase)typeof(SMS).Assembly.GetType("Tools.settingTools.Settings").GetProperty("Default").GetValue(null);
             settings["SmsApiAddress"] = "http://127.0.0.1:8091";
             settings["BandarAddress"] = "http://127.0.0.1:8092";
+            settings["SmsApiKey"] = SmsKey;
+            settings["SmsLineNumber"] = 30004505000002L;
         }
     }
 }

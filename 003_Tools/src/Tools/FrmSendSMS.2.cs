@@ -2,7 +2,6 @@ using System;
 using System.Drawing;
 using System.Net.Http;
 using System.Windows.Forms;
-using AccData;
 using System.Net.Http.Headers;
 using Newtonsoft.Json;
 

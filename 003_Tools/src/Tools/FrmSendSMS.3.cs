@@ -1,7 +1,5 @@
-using AccData;
 using AccWin.AccTools;
 using FenletorLib;
-using Common;
 using ComponentFactory.Krypton.Toolkit;
 using System.Windows.Forms;
 

@@ -1,9 +1,6 @@
-using AccData;
 using System.Drawing;
 using System.Net.Http;
 using System.Windows.Forms;
-using AccTools;
-using FenletorTools;
 using FenletorLib;
 using System.Xml.XPath;
 using ComponentFactory.Krypton.Toolkit;

@@ -1,5 +1,3 @@
-using AccData;
-using AccTools;
 using AccWin.AccTools;
 using ComponentFactory.Krypton.Toolkit;
 using System.Windows.Forms;

@@ -392,5 +392,331 @@ namespace Tools
             InitializeComponentPart9();
             InitializeComponentPart10();
         }
+
+        /// <summary>
+        /// Required designer variable.
+        /// </summary>
+        private System.ComponentModel.IContainer components;
+
+        /// <summary>
+        /// Clean up any resources being used.
+        /// </summary>
+        /// <param name="disposing">true if managed resources should be disposed; otherwise, false.</param>
+        protected override void Dispose(bool disposing)
+        {
+            if (disposing && (components != null))
+            {
+                components.Dispose();
+            }
+            base.Dispose(disposing);
+        }
+
+        /// <summary>
+        /// The controls' properties and layout, the grid's binding and the event hookups.
+        /// </summary>
+        private void InitializeComponentPart10()
+        {
+            // 
+            // panel1
+            // 
+            panel1.Controls.Add(lblMsg);
+            panel1.Controls.Add(lblCount);
+            panel1.Controls.Add(btnOk);
+            panel1.Controls.Add(btnCancel);
+            panel1.Dock = System.Windows.Forms.DockStyle.Bottom;
+            panel1.Name = "panel1";
+            panel1.Padding = new System.Windows.Forms.Padding(10, 5, 10, 5);
+            panel1.Size = new System.Drawing.Size(760, 60);
+            panel1.TabIndex = 5;
+            // 
+            // btnOk
+            // 
+            btnOk.Dock = System.Windows.Forms.DockStyle.Right;
+            btnOk.Name = "btnOk";
+            btnOk.Size = new System.Drawing.Size(110, 50);
+            btnOk.TabIndex = 0;
+            btnOk.Text = "ارسال";
+            btnOk.Click += new System.EventHandler(btnOk_Click);
+            // 
+            // btnCancel
+            // 
+            btnCancel.DialogResult = System.Windows.Forms.DialogResult.Cancel;
+            btnCancel.Dock = System.Windows.Forms.DockStyle.Left;
+            btnCancel.Name = "btnCancel";
+            btnCancel.Size = new System.Drawing.Size(110, 50);
+            btnCancel.TabIndex = 1;
+            btnCancel.Text = "انصراف";
+            btnCancel.Click += new System.EventHandler(btnCancel_Click);
+            // 
+            // lblCount
+            // 
+            lblCount.Dock = System.Windows.Forms.DockStyle.Top;
+            lblCount.Name = "lblCount";
+            lblCount.Size = new System.Drawing.Size(520, 22);
+            lblCount.TabIndex = 2;
+            lblCount.Text = "0";
+            lblCount.TextAlign = System.Drawing.ContentAlignment.MiddleCenter;
+            // 
+            // lblMsg
+            // 
+            lblMsg.Dock = System.Windows.Forms.DockStyle.Fill;
+            lblMsg.ForeColor = System.Drawing.Color.Maroon;
+            lblMsg.Name = "lblMsg";
+            lblMsg.Size = new System.Drawing.Size(520, 28);
+            lblMsg.TabIndex = 3;
+            lblMsg.TextAlign = System.Drawing.ContentAlignment.MiddleCenter;
+            // 
+            // grbReciver
+            // 
+            grbReciver.Controls.Add(grdPersons);
+            grbReciver.Dock = System.Windows.Forms.DockStyle.Fill;
+            grbReciver.Name = "grbReciver";
+            grbReciver.Size = new System.Drawing.Size(760, 200);
+            grbReciver.TabIndex = 2;
+            grbReciver.TabStop = false;
+            grbReciver.Text = "گیرندگان";
+            // 
+            // grdPersons
+            // 
+            grdPersons.AllowUserToAddRows = false;
+            grdPersons.AutoGenerateColumns = false;
+            grdPersons.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill;
+            grdPersons.Columns.AddRange(new System.Windows.Forms.DataGridViewColumn[] {
+            sendDataGridViewCheckBoxColumn,
+            nameDataGridViewTextBoxColumn,
+            mobileDataGridViewTextBoxColumn,
+            value1DataGridViewTextBoxColumn,
+            value2DataGridViewTextBoxColumn});
+            grdPersons.DataSource = dsTempBindingSource;
+            grdPersons.Dock = System.Windows.Forms.DockStyle.Fill;
+            grdPersons.Name = "grdPersons";
+            grdPersons.TabIndex = 0;
+            grdPersons.CurrentCellDirtyStateChanged += new System.EventHandler(grdPersons_CurrentCellDirtyStateChanged);
+            // 
+            // sendDataGridViewCheckBoxColumn
+            // 
+            sendDataGridViewCheckBoxColumn.DataPropertyName = "Send";
+            sendDataGridViewCheckBoxColumn.FillWeight = 30F;
+            sendDataGridViewCheckBoxColumn.HeaderText = "ارسال";
+            sendDataGridViewCheckBoxColumn.Name = "sendDataGridViewCheckBoxColumn";
+            // 
+            // nameDataGridViewTextBoxColumn
+            // 
+            nameDataGridViewTextBoxColumn.DataPropertyName = "Name";
+            nameDataGridViewTextBoxColumn.HeaderText = "نام";
+            nameDataGridViewTextBoxColumn.Name = "nameDataGridViewTextBoxColumn";
+            // 
+            // mobileDataGridViewTextBoxColumn
+            // 
+            mobileDataGridViewTextBoxColumn.DataPropertyName = "Mobile";
+            mobileDataGridViewTextBoxColumn.HeaderText = "موبایل";
+            mobileDataGridViewTextBoxColumn.Name = "mobileDataGridViewTextBoxColumn";
+            // 
+            // value1DataGridViewTextBoxColumn
+            // 
+            value1DataGridViewTextBoxColumn.DataPropertyName = "Value1";
+            value1DataGridViewTextBoxColumn.HeaderText = "مقدار ۱";
+            value1DataGridViewTextBoxColumn.Name = "value1DataGridViewTextBoxColumn";
+            // 
+            // value2DataGridViewTextBoxColumn
+            // 
+            value2DataGridViewTextBoxColumn.DataPropertyName = "Value2";
+            value2DataGridViewTextBoxColumn.HeaderText = "مقدار ۲";
+            value2DataGridViewTextBoxColumn.Name = "value2DataGridViewTextBoxColumn";
+            // 
+            // dsTempBindingSource
+            // 
+            dsTempBindingSource.DataMember = "Recipients";
+            dsTempBindingSource.DataSource = dsTemp;
+            dsTempBindingSource.CurrentChanged += new System.EventHandler(dsTempBindingSource_CurrentChanged);
+            dsTempBindingSource.ListChanged += new System.ComponentModel.ListChangedEventHandler(dsTempBindingSource_ListChanged);
+            // 
+            // dsTemp
+            // 
+            dsTemp.DataSetName = "dsTemp";
+            // 
+            // groupBox1
+            // 
+            groupBox1.Controls.Add(txtTemplate);
+            groupBox1.Controls.Add(lblTempleteCount);
+            groupBox1.Dock = System.Windows.Forms.DockStyle.Bottom;
+            groupBox1.Name = "groupBox1";
+            groupBox1.Size = new System.Drawing.Size(760, 110);
+            groupBox1.TabIndex = 3;
+            groupBox1.TabStop = false;
+            groupBox1.Text = "متن الگو: {Name}، {Value1} و {Value2} جای مقادیر هر گیرنده";
+            // 
+            // txtTemplate
+            // 
+            txtTemplate.Dock = System.Windows.Forms.DockStyle.Fill;
+            txtTemplate.Multiline = true;
+            txtTemplate.Size = new System.Drawing.Size(754, 66);
+            txtTemplate.Name = "txtTemplate";
+            txtTemplate.TabIndex = 0;
+            txtTemplate.TextChanged += new System.EventHandler(txtTemplate_TextChanged);
+            // 
+            // lblTempleteCount
+            // 
+            lblTempleteCount.Dock = System.Windows.Forms.DockStyle.Bottom;
+            lblTempleteCount.Name = "lblTempleteCount";
+            lblTempleteCount.Size = new System.Drawing.Size(754, 20);
+            lblTempleteCount.TabIndex = 1;
+            lblTempleteCount.Text = "0";
+            // 
+            // groupBox2
+            // 
+            groupBox2.Controls.Add(txtSample);
+            groupBox2.Controls.Add(lblSampleCount);
+            groupBox2.Dock = System.Windows.Forms.DockStyle.Bottom;
+            groupBox2.Name = "groupBox2";
+            groupBox2.Size = new System.Drawing.Size(760, 110);
+            groupBox2.TabIndex = 4;
+            groupBox2.TabStop = false;
+            groupBox2.Text = "نمونه پیام گیرنده جاری";
+            // 
+            // txtSample
+            // 
+            txtSample.Dock = System.Windows.Forms.DockStyle.Fill;
+            txtSample.Multiline = true;
+            txtSample.Size = new System.Drawing.Size(754, 66);
+            txtSample.Name = "txtSample";
+            txtSample.ReadOnly = true;
+            txtSample.TabIndex = 0;
+            // 
+            // lblSampleCount
+            // 
+            lblSampleCount.Dock = System.Windows.Forms.DockStyle.Bottom;
+            lblSampleCount.Name = "lblSampleCount";
+            lblSampleCount.Size = new System.Drawing.Size(754, 20);
+            lblSampleCount.TabIndex = 1;
+            lblSampleCount.Text = "0";
+            // 
+            // panel2
+            // 
+            panel2.Controls.Add(lblRemSMS);
+            panel2.Controls.Add(btnSendSample);
+            panel2.Controls.Add(txtLineNumber);
+            panel2.Dock = System.Windows.Forms.DockStyle.Top;
+            panel2.Name = "panel2";
+            panel2.Padding = new System.Windows.Forms.Padding(5);
+            panel2.Size = new System.Drawing.Size(760, 40);
+            panel2.TabIndex = 1;
+            // 
+            // txtLineNumber
+            // 
+            txtLineNumber.Dock = System.Windows.Forms.DockStyle.Right;
+            txtLineNumber.Maximum = new decimal(new int[] { -1, -1, 0, 0 });
+            txtLineNumber.Name = "txtLineNumber";
+            txtLineNumber.RightToLeft = System.Windows.Forms.RightToLeft.No;
+            txtLineNumber.Size = new System.Drawing.Size(180, 26);
+            txtLineNumber.TabIndex = 0;
+            // 
+            // btnSendSample
+            // 
+            btnSendSample.Dock = System.Windows.Forms.DockStyle.Left;
+            btnSendSample.Name = "btnSendSample";
+            btnSendSample.Size = new System.Drawing.Size(130, 30);
+            btnSendSample.TabIndex = 2;
+            btnSendSample.Text = "ارسال نمونه";
+            btnSendSample.Click += new System.EventHandler(btnSendSample_Click);
+            // 
+            // lblRemSMS
+            // 
+            lblRemSMS.Dock = System.Windows.Forms.DockStyle.Fill;
+            lblRemSMS.ForeColor = System.Drawing.Color.Navy;
+            lblRemSMS.Name = "lblRemSMS";
+            lblRemSMS.TabIndex = 1;
+            lblRemSMS.TextAlign = System.Drawing.ContentAlignment.MiddleCenter;
+            // 
+            // lblTitle
+            // 
+            lblTitle.AutoSize = false;
+            lblTitle.Dock = System.Windows.Forms.DockStyle.Top;
+            lblTitle.Font = new System.Drawing.Font("Tahoma", 12F, System.Drawing.FontStyle.Bold);
+            lblTitle.Name = "lblTitle";
+            lblTitle.Size = new System.Drawing.Size(760, 32);
+            lblTitle.TabIndex = 0;
+            lblTitle.Text = "ارسال پیامک";
+            lblTitle.TextAlignment = System.Drawing.ContentAlignment.MiddleCenter;
+            // 
+            // FrmSendSMS
+            // 
+            AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font;
+            CancelButton = btnCancel;
+            ClientSize = new System.Drawing.Size(760, 560);
+            Controls.Add(grbReciver);
+            Controls.Add(groupBox1);
+            Controls.Add(groupBox2);
+            Controls.Add(panel2);
+            Controls.Add(lblTitle);
+            Controls.Add(panel1);
+            Name = "FrmSendSMS";
+            RightToLeft = System.Windows.Forms.RightToLeft.Yes;
+            StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen;
+            Text = "ارسال پیامک";
+            Load += new System.EventHandler(FrmSendSMS_Load);
+            panel1.ResumeLayout(false);
+            ((System.ComponentModel.ISupportInitialize)btnOk).EndInit();
+            ((System.ComponentModel.ISupportInitialize)btnCancel).EndInit();
+            grbReciver.ResumeLayout(false);
+            ((System.ComponentModel.ISupportInitialize)grdPersons).EndInit();
+            ((System.ComponentModel.ISupportInitialize)dsTempBindingSource).EndInit();
+            ((System.ComponentModel.ISupportInitialize)dsTemp).EndInit();
+            groupBox1.ResumeLayout(false);
+            groupBox1.PerformLayout();
+            groupBox2.ResumeLayout(false);
+            groupBox2.PerformLayout();
+            panel2.ResumeLayout(false);
+            ((System.ComponentModel.ISupportInitialize)txtLineNumber).EndInit();
+            ((System.ComponentModel.ISupportInitialize)btnSendSample).EndInit();
+            ((System.ComponentModel.ISupportInitialize)lblTitle).EndInit();
+            ResumeLayout(false);
+        }
+
+        private System.Windows.Forms.Panel panel1;
+        private Telerik.WinControls.UI.RadButton btnOk;
+        private Telerik.WinControls.UI.RadButton btnCancel;
+        private System.Windows.Forms.GroupBox grbReciver;
+        private AccWin.AccTools.azDataGridViw grdPersons;
+        private System.Windows.Forms.DataGridViewCheckBoxColumn sendDataGridViewCheckBoxColumn;
+        private System.Windows.Forms.DataGridViewTextBoxColumn nameDataGridViewTextBoxColumn;
+        private System.Windows.Forms.DataGridViewTextBoxColumn mobileDataGridViewTextBoxColumn;
+        private System.Windows.Forms.DataGridViewTextBoxColumn value1DataGridViewTextBoxColumn;
+        private System.Windows.Forms.DataGridViewTextBoxColumn value2DataGridViewTextBoxColumn;
+        private System.Windows.Forms.BindingSource dsTempBindingSource;
+        public FenletorLib.dsTemp dsTemp;
+        private System.Windows.Forms.DataGridViewCheckBoxColumn SelectedDataGridViewCheckBoxColumn;
+        private System.Windows.Forms.DataGridViewTextBoxColumn TypeDataGridViewTextBoxColumn;
+        private System.Windows.Forms.DataGridViewTextBoxColumn CommittteeCodeDataGridViewTextBoxColumn;
+        private System.Windows.Forms.DataGridViewTextBoxColumn dgcCode2;
+        private System.Windows.Forms.DataGridViewTextBoxColumn CodeDataGridViewTextBoxColumn;
+        private System.Windows.Forms.DataGridViewTextBoxColumn TitleDataGridViewTextBoxColumn;
+        private System.Windows.Forms.DataGridViewTextBoxColumn RemDebitDataGridViewTextBoxColumn;
+        private System.Windows.Forms.DataGridViewTextBoxColumn RemCreditDataGridViewTextBoxColumn;
+        private System.Windows.Forms.DataGridViewTextBoxColumn DebitDataGridViewTextBoxColumn;
+        private System.Windows.Forms.DataGridViewTextBoxColumn CreditDataGridViewTextBoxColumn;
+        private System.Windows.Forms.DataGridViewCheckBoxColumn dataGridViewCheckBoxColumn1;
+        private System.Windows.Forms.DataGridViewTextBoxColumn dataGridViewTextBoxColumn1;
+        private System.Windows.Forms.DataGridViewTextBoxColumn dataGridViewTextBoxColumn2;
+        private System.Windows.Forms.DataGridViewTextBoxColumn dataGridViewTextBoxColumn3;
+        private System.Windows.Forms.DataGridViewTextBoxColumn dataGridViewTextBoxColumn4;
+        private System.Windows.Forms.DataGridViewTextBoxColumn dataGridViewTextBoxColumn5;
+        private System.Windows.Forms.DataGridViewTextBoxColumn dataGridViewTextBoxColumn6;
+        private System.Windows.Forms.DataGridViewTextBoxColumn dataGridViewTextBoxColumn7;
+        private System.Windows.Forms.DataGridViewTextBoxColumn dataGridViewTextBoxColumn8;
+        private System.Windows.Forms.DataGridViewTextBoxColumn dataGridViewTextBoxColumn9;
+        private System.Windows.Forms.GroupBox groupBox1;
+        private System.Windows.Forms.TextBox txtTemplate;
+        private System.Windows.Forms.GroupBox groupBox2;
+        private System.Windows.Forms.TextBox txtSample;
+        private System.Windows.Forms.Label lblSampleCount;
+        private System.Windows.Forms.Label lblTempleteCount;
+        private System.Windows.Forms.Label lblCount;
+        private System.Windows.Forms.Label lblMsg;
+        private System.Windows.Forms.Panel panel2;
+        private azNumericUpDown txtLineNumber;
+        private Telerik.WinControls.UI.RadButton btnSendSample;
+        private System.Windows.Forms.Label lblRemSMS;
+        private Telerik.WinControls.UI.RadLabel lblTitle;
     }
 }

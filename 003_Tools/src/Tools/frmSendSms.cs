@@ -9,6 +9,129 @@ namespace Tools
 {
     public partial class FrmSendSMS : BaseFormKryp
     {
+        private readonly SMS sms = new SMS();
+
+        /// <summary>
+        /// The caller hands the recipients in through dsTemp.Recipients: Send, Name, Mobile,
+        /// Value1 and Value2.
+        /// </summary>
+        public FrmSendSMS()
+        {
+            InitializeComponent();
+        }
+
+        private void FrmSendSMS_Load(object sender, System.EventArgs e)
+        {
+            txtLineNumber.Value = Settings.Default.SmsLineNumber;
+            ShowCredit();
+        }
+
+        private void ShowCredit()
+        {
+            string result;
+            lblRemSMS.Text = sms.GetUserCredit(Settings.Default.SmsApiKey, out result);
+        }
+
+        /// <summary>
+        /// The template with {Name}, {Value1} and {Value2} replaced by the row's values.
+        /// </summary>
+        private string FillTemplate(System.Data.DataRowView row)
+        {
+            if (row == null)
+                return string.Empty;
+            return txtTemplate.Text.Replace("{Name}", row["Name"].ToString())
+                .Replace("{Value1}", row["Value1"].ToString())
+                .Replace("{Value2}", row["Value2"].ToString());
+        }
+
+        private void ShowSample()
+        {
+            txtSample.Text = FillTemplate(dsTempBindingSource.Current as System.Data.DataRowView);
+            lblTempleteCount.Text = txtTemplate.Text.Length.ToString();
+            lblSampleCount.Text = txtSample.Text.Length.ToString();
+        }
+
+        private System.Data.DataRowView[] CheckedRows()
+        {
+            var rows = new System.Collections.Generic.List<System.Data.DataRowView>();
+            foreach (System.Data.DataRowView row in dsTempBindingSource)
+                if (row["Send"] is bool && (bool)row["Send"])
+                    rows.Add(row);
+            return rows.ToArray();
+        }
+
+        private void txtTemplate_TextChanged(object sender, System.EventArgs e)
+        {
+            ShowSample();
+        }
+
+        private void dsTempBindingSource_CurrentChanged(object sender, System.EventArgs e)
+        {
+            ShowSample();
+        }
+
+        private void dsTempBindingSource_ListChanged(object sender, System.ComponentModel.ListChangedEventArgs e)
+        {
+            lblCount.Text = CheckedRows().Length.ToString();
+            ShowSample();
+        }
+
+        /// <summary>A ticked check box is committed at once, so the count follows it.</summary>
+        private void grdPersons_CurrentCellDirtyStateChanged(object sender, System.EventArgs e)
+        {
+            if (grdPersons.IsCurrentCellDirty)
+                grdPersons.CommitEdit(DataGridViewDataErrorContexts.Commit);
+        }
+
+        private bool TemplateGiven()
+        {
+            if (txtTemplate.Text.Trim() != string.Empty)
+                return true;
+            AzimiLib.AzMsgBox.Show("متن الگوی پیام را وارد کنید.", "توجه");
+            txtTemplate.Focus();
+            return false;
+        }
+
+        private void btnSendSample_Click(object sender, System.EventArgs e)
+        {
+            var row = dsTempBindingSource.Current as System.Data.DataRowView;
+            if (!TemplateGiven() || row == null)
+                return;
+            string result;
+            sms.SendMessage(Settings.Default.SmsApiKey, new[] { row["Mobile"].ToString() }, System.DateTime.Now,
+                (long)txtLineNumber.Value, txtSample.Text, out result);
+            lblMsg.Text = row["Name"] + ": " + result.Replace("\r\n", " ");
+            ShowCredit();
+        }
+
+        /// <summary>Sends each checked recipient its own filled text, and shows each result.</summary>
+        private void btnOk_Click(object sender, System.EventArgs e)
+        {
+            if (!TemplateGiven())
+                return;
+            var rows = CheckedRows();
+            if (rows.Length == 0)
+            {
+                AzimiLib.AzMsgBox.Show("هیچ گیرنده‌ای انتخاب نشده است.", "توجه");
+                return;
+            }
+            var results = new System.Text.StringBuilder();
+            foreach (var row in rows)
+            {
+                string result;
+                sms.SendMessage(Settings.Default.SmsApiKey, new[] { row["Mobile"].ToString() }, System.DateTime.Now,
+                    (long)txtLineNumber.Value, FillTemplate(row), out result);
+                results.AppendLine(row["Name"] + ": " + result.Replace("\r\n", " "));
+            }
+            lblMsg.Text = results.ToString().TrimEnd();
+            ShowCredit();
+        }
+
+        private void btnCancel_Click(object sender, System.EventArgs e)
+        {
+            Close();
+        }
+
         /// <summary>
         /// Sets every listed button style and state value to Inherit, so each uses the palette's
         /// inherited look.

@@ -2,7 +2,7 @@ namespace Tools.settingTools {
     
     
     /// <summary>
-    /// The addresses of the web services that Tools calls; a program's .config may point them elsewhere.
+    /// The web services that Tools calls and the SMS panel's key and line; a program's .config may set them.
     /// </summary>
     [global::System.Runtime.CompilerServices.CompilerGeneratedAttribute()]
     internal sealed partial class Settings : global::System.Configuration.ApplicationSettingsBase {
@@ -28,6 +28,22 @@ namespace Tools.settingTools {
         public string BandarAddress {
             get {
                 return ((string)(this["BandarAddress"]));
+            }
+        }
+        
+        [global::System.Configuration.ApplicationScopedSettingAttribute()]
+        [global::System.Configuration.DefaultSettingValueAttribute("")]
+        public string SmsApiKey {
+            get {
+                return ((string)(this["SmsApiKey"]));
+            }
+        }
+        
+        [global::System.Configuration.ApplicationScopedSettingAttribute()]
+        [global::System.Configuration.DefaultSettingValueAttribute("0")]
+        public long SmsLineNumber {
+            get {
+                return ((long)(this["SmsLineNumber"]));
             }
         }
     }
