@@ -111,7 +111,6 @@ Partial Public Class ChickenTableAdapter
         Me._adapter.UpdateCommand.Parameters.AddRange(written.Select(Function(c) NewParameter("@" & c.ColumnName, c, DataRowVersion.Current, False)).ToArray())
         Me._adapter.UpdateCommand.Parameters.AddRange(originals.Select(Function(p) CType(CType(p, ICloneable).Clone(), SqlParameter)).ToArray())
         Me._adapter.UpdateCommand.Parameters.Add(NewParameter("@ID", table.Columns("ID"), DataRowVersion.Current, False))
-        Me.Transaction = Me._transaction
     End Sub
 
     ''' <summary>A parameter bound to a column; an IsNull flag is an Int that is 1 where the value is NULL.</summary>

@@ -92,15 +92,21 @@ namespace Tools
             return false;
         }
 
+        /// <summary>Sends text to the row's mobile on the chosen line; returns the row's name and the result.</summary>
+        private string SendTo(System.Data.DataRowView row, string text)
+        {
+            string result;
+            sms.SendMessage(Settings.Default.SmsApiKey, new[] { row["Mobile"].ToString() }, System.DateTime.Now,
+                (long)txtLineNumber.Value, text, out result);
+            return row["Name"] + ": " + result.Replace("\r\n", " ");
+        }
+
         private void btnSendSample_Click(object sender, System.EventArgs e)
         {
             var row = dsTempBindingSource.Current as System.Data.DataRowView;
             if (!TemplateGiven() || row == null)
                 return;
-            string result;
-            sms.SendMessage(Settings.Default.SmsApiKey, new[] { row["Mobile"].ToString() }, System.DateTime.Now,
-                (long)txtLineNumber.Value, txtSample.Text, out result);
-            lblMsg.Text = row["Name"] + ": " + result.Replace("\r\n", " ");
+            lblMsg.Text = SendTo(row, txtSample.Text);
             ShowCredit();
         }
 
@@ -117,12 +123,7 @@ namespace Tools
             }
             var results = new System.Text.StringBuilder();
             foreach (var row in rows)
-            {
-                string result;
-                sms.SendMessage(Settings.Default.SmsApiKey, new[] { row["Mobile"].ToString() }, System.DateTime.Now,
-                    (long)txtLineNumber.Value, FillTemplate(row), out result);
-                results.AppendLine(row["Name"] + ": " + result.Replace("\r\n", " "));
-            }
+                results.AppendLine(SendTo(row, FillTemplate(row)));
             lblMsg.Text = results.ToString().TrimEnd();
             ShowCredit();
         }
