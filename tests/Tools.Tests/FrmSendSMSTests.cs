@@ -45,7 +45,7 @@ namespace Tools.Tests
             WithForm(new[] { new object[] { true, "علی", Mobile(), "1200", "اسفند" }, new object[] { false, "رضا", Mobile(), "800", "بهمن" } }, form =>
             {
                 Assert.Equal(30004505000002m, Find<NumericUpDown>(form, "txtLineNumber").Value);
-                Assert.Matches(@"^تعداد\(پیامک\):\d+$", Find<Label>(form, "lblRemSMS").Text);
+                Assert.Matches(@"^تعداد\(پیامک\):[\d,]+$", Find<Label>(form, "lblRemSMS").Text);
                 Find<TextBox>(form, "txtTemplate").Text = "{Name} عزیز، مانده {Value1} تا {Value2}";
                 Assert.Equal("علی عزیز، مانده 1200 تا اسفند", Find<TextBox>(form, "txtSample").Text);
                 Assert.Equal(new[] { "39", "29", "1" }, new[] { "lblTempleteCount", "lblSampleCount", "lblCount" }.Select(n => Find<Label>(form, n).Text));
@@ -63,11 +63,11 @@ namespace Tools.Tests
             string[] mobiles = { Mobile(), Mobile(), Mobile() };
             WithForm(new[] { new object[] { true, "علی", mobiles[0], "1", "" }, new object[] { false, "رضا", mobiles[1], "2", "" }, new object[] { true, "مینا", mobiles[2], "3", "" } }, form =>
             {
-                int credit = int.Parse(Find<Label>(form, "lblRemSMS").Text.Split(':')[1]);
+                int credit = int.Parse(Find<Label>(form, "lblRemSMS").Text.Split(':')[1], System.Globalization.NumberStyles.AllowThousands);
                 Find<TextBox>(form, "txtTemplate").Text = "سلام {Name} {Value1}";
                 Find<Button>(form, "btnOk").PerformClick();
                 Assert.Equal("علی: وضعیت:1 موفق" + Environment.NewLine + "مینا: وضعیت:1 موفق", Find<Label>(form, "lblMsg").Text);
-                Assert.Equal("تعداد(پیامک):" + (credit - 2), Find<Label>(form, "lblRemSMS").Text);
+                Assert.Equal("تعداد(پیامک):" + (credit - 2).ToString("N0"), Find<Label>(form, "lblRemSMS").Text);
 
                 Find<Button>(form, "btnSendSample").PerformClick();
             });

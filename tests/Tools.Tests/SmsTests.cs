@@ -20,7 +20,7 @@ namespace Tools.Tests
         int Credit()
         {
             string result;
-            return int.Parse(Regex.Match(sms.GetUserCredit(Key, out result), @"\d+$").Value);
+            return int.Parse(Regex.Match(sms.GetUserCredit(Key, out result), @"[\d,]+$").Value, System.Globalization.NumberStyles.AllowThousands);
         }
 
         [Fact]
