@@ -35,7 +35,8 @@ Public Class CreateNewDatabase
     End Sub
 
     Public Sub AttachAllDatabases(folderPath As String)
-        Dim files As String() = Directory.GetFiles(folderPath, "*.mdf")
+        ' A program without a Data folder has nothing to attach.
+        Dim files As String() = If(Directory.Exists(folderPath), Directory.GetFiles(folderPath, "*.mdf"), New String() {})
         For Each file As String In files
             FenletorLib.WaitMessage.Show("اتچ کردن " & file, "")
             Call Common.AttachDB(file)
@@ -85,10 +86,10 @@ Public Class CreateNewDatabase
         Dim dbName = txtDBName.Text.Trim & " " & numYear.Value
 
         FenletorLib.WaitMessage.Show("ایجاد بانک اطلاعاتی", "")
-        ' Folder and name are joined with a backslash, and doubled backslashes are then collapsed,
-        ' so a folder typed with a trailing backslash still works: "D:\Data\" and "Accounting
-        ' 1402" become "D:\Data\Accounting 1402".
-        Call Common.CreateNewDB(dbName, String.Concat(txtDataLoc.Text, "\", dbName).Replace("\\", "\"), txtCoName.Text)
+        ' The folder's trailing backslashes are cut before folder and name are joined with one, so
+        ' a folder typed with a trailing backslash still works and a network share keeps its
+        ' leading "\\": "D:\Data\" and "Accounting 1402" become "D:\Data\Accounting 1402".
+        Call Common.CreateNewDB(dbName, String.Concat(txtDataLoc.Text.TrimEnd("\"c), "\", dbName), txtCoName.Text)
         FenletorLib.WaitMessage.Hide()
 
         Me.Cursor = Cursors.Default

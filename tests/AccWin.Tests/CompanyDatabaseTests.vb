@@ -31,6 +31,10 @@ Public Class CompanyDatabaseTests
         Assert.Contains(name, UserDatabases())
         Assert.Equal({"شرکت مرغداری"}, Column(name, "SELECT CoName FROM CompanyInfo"))
         Assert.Empty(Column(name, "SELECT ID FROM Chicken"))
+
+        ' A folder on a network share keeps its leading "\\" (the stand-in writes "\" as "/").
+        ClickOk("Share", "\\" & folder.TrimStart("/"c).Replace("/", "\"), "شرکت")
+        Assert.Contains("//" & folder.TrimStart("/"c) & "/Share " & year & ".mdf", Column("master", "SELECT physical_name FROM sys.databases"))
     End Sub
 
     <Fact>
