@@ -73,7 +73,7 @@ namespace Tools.Tests
         {
             var orders = new dsExchange().Order;
             var withOwnCode = Order(orders, "501", 55);
-            Order(orders, "502", 0);
+            Order(orders, "502", 0).Request = 0;
             Order(orders, "503", 0).Delete();
             AccWin.AccTools.SharedData.AppConfig.Company.SellFactor.bandarKotajNumberPref = "K-";
             var answer = Run(b => b.SendAddress(orders, false));
@@ -87,6 +87,7 @@ namespace Tools.Tests
             Assert.Equal(new string('ت', 70), listed[0]["explanations"]);
             Assert.Equal("K-C12", listed[0]["kotajNumber"]);
             Assert.Equal(25000L, listed[0]["weight"]);
+            Assert.Equal(0L, listed[1]["weight"]);
             Assert.Equal(true, listed[0]["sendTraili"]);
         }
 
@@ -106,6 +107,7 @@ namespace Tools.Tests
             Assert.Equal(new object[] { "600", "77", "5703", "ثبت شد" }, new[] { answer["hamlCode"], answer["companyCode"], answer["havCode"], answer["result"] });
 
             factor.HamlCode = 601;
+            factor.Request = 0;
             Assert.Equal("601", Run(b => b.SendAddress("600", 3, new[] { factor })).Rows[0]["hamlCode"]);
         }
 

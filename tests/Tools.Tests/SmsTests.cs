@@ -64,6 +64,7 @@ namespace Tools.Tests
         [InlineData("ExtractData", "{\"status\":1,\"data\":null}", "")]
         [InlineData("ExtractCredit", "{\"status\":1,\"data\":250}", "تعداد(پیامک):250")]
         [InlineData("ExtractCredit", "{\"status\":1,\"data\":\"x\"}", "وضعیت پیش بینی نشده")]
+        [InlineData("ExtractCredit", "{\"status\":1,\"data\":{\"credit\":12.5,\"smsCount\":100}}", "اعتبار باقیمانده(پیامک):12\nتعداد(پیامک):100")]
         [InlineData("ExtractCredit", "{\"status\":1}", "")]
         public void ExtractMethodsReadTheirFields(string method, string json, string expected)
         {

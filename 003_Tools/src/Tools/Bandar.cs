@@ -220,7 +220,7 @@ namespace Tools
                         i.Append("\",\r\n \"groupCode\": \"" + "1");
                         // Weight is written as a bare JSON number, unquoted, unlike the other
                         // fields.
-                        i.Append("\",\r\n \"weight\": " + adr.Request.ToString("#"));
+                        i.Append("\",\r\n \"weight\": " + adr.Request.ToString("0"));
                         // bool.ToString gives True or False, and lowering them yields the JSON
                         // literals true and false.
                         i.Append(",\r\n \"sendTraili\": " + adr.Trailer.ToString().ToLower());
@@ -301,7 +301,7 @@ namespace Tools
                         i.Append("\",\r\n \"receiverNationalCode\": \"" + JsonText(adr.MelliCode.Trim()));
                         i.Append("\",\r\n \"receiverJahadYektaCode\": \"" + JsonText(adr.DestCode.Trim()));
                         i.Append("\",\r\n \"groupCode\": \"" + "1");
-                        i.Append("\",\r\n \"weight\": " + adr.Request.ToString("#"));
+                        i.Append("\",\r\n \"weight\": " + adr.Request.ToString("0"));
                         i.Append(",\r\n \"sendTraili\": " + adr.Trailer.ToString().ToLower());
                         i.Append("\r\n }");
                         acc++;

@@ -1,4 +1,5 @@
 using System;
+using System.Globalization;
 using System.Net.Http;
 using System.Net.Http.Headers;
 using FenletorLib;
@@ -83,7 +84,7 @@ namespace Tools
                     return 0;
                 Json = Json.Substring(i + StartString.Length, j - i - StartString.Length);
                 double D;
-                if (!double.TryParse(Json, out D))
+                if (!double.TryParse(Json, NumberStyles.Float, CultureInfo.InvariantCulture, out D))
                     D = 0;
                 return D;
             }
@@ -107,28 +108,24 @@ namespace Tools
                 {
                     // جدایی اعتبار از بقیه رشته 
                     j = Json.IndexOf(":");
-                    // Parses the text before the first comma, less its last character; this
-                    // matches only when the amount is the first field and written bare, as in
-                    // {"credit":12.5,... where the amount field name would also be in the text.
-                    if (!double.TryParse(Json.Substring(0, i - 1), out amount))
+                    // The amount is the first field, read between its colon and the first comma,
+                    // as in {"credit":12.5,...
+                    if (!double.TryParse(Json.Substring(j + 1, i - j - 1), NumberStyles.Float, CultureInfo.InvariantCulture, out amount))
                         LastStr = "اعتبار: نامشخص";
                     else
                         LastStr = "اعتبار باقیمانده(پیامک):" + ((int)amount).ToString();
                     // جدایی تعداد از بقیه رشته 
-                    i = i + 2 + "\"smsCount\":".Length;
+                    i = Json.IndexOf("\"smsCount\":") + "\"smsCount\":".Length;
                     if (Json.IndexOf("smsCount") > 0)
                     {
-                        // The second argument is taken as a length here, though it is an index
-                        // found from the start of the string, so the span can run past the closing
-                        // brace or the end; a failed parse or an ArgumentOutOfRangeException gives
-                        // the count as unknown or reaches the caller's catch.
-                        if (double.TryParse(Json.Substring(i, Json.IndexOf("}", i)), out smsCount) == false)
+                        // The closing brace was cut off above, so the count runs to the end.
+                        if (double.TryParse(Json.Substring(i), NumberStyles.Float, CultureInfo.InvariantCulture, out smsCount) == false)
                             LastStr = LastStr + "\n" + "تعداد: نامشخص";
                         else
                             LastStr = LastStr + "\n" + "تعداد(پیامک):" + smsCount.ToString("N0");
                     }
                 }
-                else if (double.TryParse(Json, out smsCount))
+                else if (double.TryParse(Json, NumberStyles.Float, CultureInfo.InvariantCulture, out smsCount))
                     LastStr = LastStr + "تعداد(پیامک):" + smsCount.ToString("N0");
                 else
                     LastStr = "وضعیت پیش بینی نشده";
