@@ -5,8 +5,6 @@ using System.Net.Http.Headers;
 using FenletorLib;
 using System.Windows.Forms;
 using Newtonsoft.Json;
-using System.Net.Http;
-using System.Net.Http.Headers;
 
 namespace Tools
 {
