@@ -10,7 +10,6 @@ using System.Net.Http.Headers;
 using AzimiLib;
 using System.Threading.Tasks;
 using Azimi = AzimiLib.Language;
-using OrderDataSet = AccWinData.dsExchange.OrderDataTable;
 
 namespace Tools
 {
@@ -160,13 +159,13 @@ namespace Tools
             }
         }
 
-        public async Task<DataTable> SendAddress(OrderDataSet dtRows, bool Debug)
+        public async Task<DataTable> SendAddress(dsExchange.OrderDataTable dtRows, bool Debug)
         {
             WaitMessage.Show("در حال ارتباط با بندر...");
             try
             {
-                var i = new StringBuilder(1000);
-                i.Append("[\r\n");
+                var body = new StringBuilder(1000);
+                body.Append("[\r\n");
                 int acc = 0;
                 foreach (dsExchange.OrderRow adr in dtRows)
                 {
@@ -177,17 +176,17 @@ namespace Tools
                     {
                         // The separator goes only before the second and later objects. With no
                         // sendable rows, an empty array is still posted.
-                        if (acc > 0) i.Append(", \r\n ");
-                        i.Append("{ \r\n \"goId\": \"" + JsonText(GoodID)) ;
-                            i.Append("\", \r\n \"hamlCode\": \"" + JsonText(adr.HAMLcode));
-                        i.Append("\", \r\n \"companyCode\": \"");
+                        if (acc > 0) body.Append(", \r\n ");
+                        body.Append("{ \r\n \"goId\": \"" + JsonText(GoodID)) ;
+                            body.Append("\", \r\n \"hamlCode\": \"" + JsonText(adr.HAMLcode));
+                        body.Append("\", \r\n \"companyCode\": \"");
                         {
                             // A positive per-row company code wins; otherwise the code given to
                             // the constructor is used.
                             if (adr.CompanyCode > 0)
-                                i.Append(adr.CompanyCode.ToString("#"));
+                                body.Append(adr.CompanyCode.ToString("#"));
                             else
-                                i.Append(JsonText(CompanyCode));
+                                body.Append(JsonText(CompanyCode));
                         }
                         // These replacements write back into the row, so the caller's table sees
                         // the cleaned text and the row becomes modified.
@@ -202,45 +201,45 @@ namespace Tools
                         adr.Destination = adr.Destination.Replace("\r", "");
                         adr.Destination = adr.Destination.Replace("\n", "");
                         adr.Destination = adr.Destination.Replace("\r\n", "");
-                        i.Append("\",\r\n \"havCode\": \"" + JsonText(adr.BuyerRef));
-                        i.Append("\",\r\n \"receiverName\": \"" + JsonText(adr.Destination.Trim()));
-                        i.Append("\", \r\n \"receiverAddress\": \"" + JsonText(adr.AddressBandar.Trim()));
-                        i.Append("\", \r\n \"receiverPostalCode\": \"" + JsonText(adr.PostalCode.Trim()));
-                        i.Append("\",\r\n \"receiverTel\": \"" + JsonText(adr.Tel.Trim()));
-                        i.Append("\",\r\n \"receiverNationalCode\": \"" + JsonText(adr.Meli.Trim()));
-                        i.Append("\",\r\n \"receiverJahadYektaCode\": \"" + JsonText(adr.DestCode.Trim()));
-                        i.Append("\",\r\n \"shenaseKharid\": \"" + JsonText(adr.BKharidId.Trim()));
-                        i.Append("\",\r\n \"shenaseTakhsis\": \"" + JsonText(adr.BTakhsis.Trim()));
-                        i.Append("\",\r\n \"explanations\": \"");
+                        body.Append("\",\r\n \"havCode\": \"" + JsonText(adr.BuyerRef));
+                        body.Append("\",\r\n \"receiverName\": \"" + JsonText(adr.Destination.Trim()));
+                        body.Append("\", \r\n \"receiverAddress\": \"" + JsonText(adr.AddressBandar.Trim()));
+                        body.Append("\", \r\n \"receiverPostalCode\": \"" + JsonText(adr.PostalCode.Trim()));
+                        body.Append("\",\r\n \"receiverTel\": \"" + JsonText(adr.Tel.Trim()));
+                        body.Append("\",\r\n \"receiverNationalCode\": \"" + JsonText(adr.Meli.Trim()));
+                        body.Append("\",\r\n \"receiverJahadYektaCode\": \"" + JsonText(adr.DestCode.Trim()));
+                        body.Append("\",\r\n \"shenaseKharid\": \"" + JsonText(adr.BKharidId.Trim()));
+                        body.Append("\",\r\n \"shenaseTakhsis\": \"" + JsonText(adr.BTakhsis.Trim()));
+                        body.Append("\",\r\n \"explanations\": \"");
                         // The explanation is cut to 70 characters before Trim, so the sent text is
                         // at most 70 characters and the row keeps the cut value.
                         if (adr.RequestText.Length > 70)
                             adr.RequestText = adr.RequestText.Substring(0, 70);
-                        i.Append(JsonText(adr.RequestText.Trim()));
-                        i.Append("\",\r\n \"groupCode\": \"" + "1");
+                        body.Append(JsonText(adr.RequestText.Trim()));
+                        body.Append("\",\r\n \"groupCode\": \"" + "1");
                         // Weight is written as a bare JSON number, unquoted, unlike the other
                         // fields.
-                        i.Append("\",\r\n \"weight\": " + adr.Request.ToString("0"));
+                        body.Append("\",\r\n \"weight\": " + adr.Request.ToString("0"));
                         // bool.ToString gives True or False, and lowering them yields the JSON
                         // literals true and false.
-                        i.Append(",\r\n \"sendTraili\": " + adr.Trailer.ToString().ToLower());
+                        body.Append(",\r\n \"sendTraili\": " + adr.Trailer.ToString().ToLower());
                         // The configured prefix and the row's cottage together form one
                         // kotajNumber string.
-                        i.Append(",\r\n \"kotajNumber\": \"" + JsonText(AppConfig.Company.SellFactor.bandarKotajNumberPref));
-                        i.Append(JsonText(adr.Cottage.Trim()) + "\"");
-                        i.Append("\r\n }");
+                        body.Append(",\r\n \"kotajNumber\": \"" + JsonText(AppConfig.Company.SellFactor.bandarKotajNumberPref));
+                        body.Append(JsonText(adr.Cottage.Trim()) + "\"");
+                        body.Append("\r\n }");
                         acc++;
                     }
 
                 }
 
-                i.Append("\r\n]");
+                body.Append("\r\n]");
                 HttpClient ht = new HttpClient();
                 var req = new HttpRequestMessage(HttpMethod.Post, settingTools.Settings.Default.BandarAddress + "/services/AddressService/api/Address/add");
                 req.Headers.Add("accept", "text/plain");
                 req.Headers.Add("AuthUser", AuthUser);
                 req.Headers.Add("AuthenticationX365", Authentication);
-                var content = new StringContent(i.ToString(), null, "application/json");
+                var content = new StringContent(body.ToString(), null, "application/json");
                 req.Content = content;
                 var s = ht.SendAsync(req).GetAwaiter().GetResult().Content.ReadAsStringAsync().GetAwaiter().GetResult();
                 // The raw reply is shown before parsing, so it is visible even when it is not a
@@ -269,8 +268,8 @@ namespace Tools
             WaitMessage.Show("در حال ارتباط با بندر...");
             try
             {
-                var i = new StringBuilder(1000);
-                i.Append("[\r\n");
+                var body = new StringBuilder(1000);
+                body.Append("[\r\n");
                 int acc = 0;
                 foreach (var adr in Rows)
                 {
@@ -286,36 +285,36 @@ namespace Tools
                         if (adr.CompanyCode > 0)
                             m_coCode = adr.CompanyCode.ToString("#");
 
-                        if (acc > 0) i.Append(", \r\n ");
-                        i.Append("{ \r\n \"goId\": \"" + JsonText(GoodID));
-                        i.Append("\", \r\n \"hamlCode\": \"" + JsonText(m_hamlCode));
-                        i.Append("\", \r\n \"companyCode\": \"" + JsonText(m_coCode));
+                        if (acc > 0) body.Append(", \r\n ");
+                        body.Append("{ \r\n \"goId\": \"" + JsonText(GoodID));
+                        body.Append("\", \r\n \"hamlCode\": \"" + JsonText(m_hamlCode));
+                        body.Append("\", \r\n \"companyCode\": \"" + JsonText(m_coCode));
                         // The invoice ID times 100 plus curYear; long keeps large IDs from
                         // overflowing int. Example: ID 57 and curYear 3 give 5703. The two parts
                         // stay separable only while curYear is 0 to 99.
-                        i.Append("\",\r\n \"havCode\": \"" + (curYear + 100L * adr.ID).ToString("#"));
-                        i.Append("\",\r\n \"receiverName\": \"" + JsonText(adr.Destination.Trim()));
-                        i.Append("\", \r\n \"receiverAddress\": \"" + JsonText(adr.Address.Trim()));
-                        i.Append("\", \r\n \"receiverPostalCode\": \"" + JsonText(adr.PostalCode.Trim()));
-                        i.Append("\",\r\n \"receiverTel\": \"" + JsonText(adr.Tel.Trim()));
-                        i.Append("\",\r\n \"receiverNationalCode\": \"" + JsonText(adr.MelliCode.Trim()));
-                        i.Append("\",\r\n \"receiverJahadYektaCode\": \"" + JsonText(adr.DestCode.Trim()));
-                        i.Append("\",\r\n \"groupCode\": \"" + "1");
-                        i.Append("\",\r\n \"weight\": " + adr.Request.ToString("0"));
-                        i.Append(",\r\n \"sendTraili\": " + adr.Trailer.ToString().ToLower());
-                        i.Append("\r\n }");
+                        body.Append("\",\r\n \"havCode\": \"" + (curYear + 100L * adr.ID).ToString("#"));
+                        body.Append("\",\r\n \"receiverName\": \"" + JsonText(adr.Destination.Trim()));
+                        body.Append("\", \r\n \"receiverAddress\": \"" + JsonText(adr.Address.Trim()));
+                        body.Append("\", \r\n \"receiverPostalCode\": \"" + JsonText(adr.PostalCode.Trim()));
+                        body.Append("\",\r\n \"receiverTel\": \"" + JsonText(adr.Tel.Trim()));
+                        body.Append("\",\r\n \"receiverNationalCode\": \"" + JsonText(adr.MelliCode.Trim()));
+                        body.Append("\",\r\n \"receiverJahadYektaCode\": \"" + JsonText(adr.DestCode.Trim()));
+                        body.Append("\",\r\n \"groupCode\": \"" + "1");
+                        body.Append("\",\r\n \"weight\": " + adr.Request.ToString("0"));
+                        body.Append(",\r\n \"sendTraili\": " + adr.Trailer.ToString().ToLower());
+                        body.Append("\r\n }");
                         acc++;
                     }
 
                 }
 
-                i.Append("\r\n]");
+                body.Append("\r\n]");
                 HttpClient ht = new HttpClient();
                 var req = new HttpRequestMessage(HttpMethod.Post, settingTools.Settings.Default.BandarAddress + "/services/AddressService/api/Address/add");
                 req.Headers.Add("accept", "text/plain");
                 req.Headers.Add("AuthUser", AuthUser);
                 req.Headers.Add("AuthenticationX365", Authentication);
-                var content = new StringContent(i.ToString(), null, "application/json");
+                var content = new StringContent(body.ToString(), null, "application/json");
                 req.Content = content;
                 var t = JsonConvert.DeserializeObject<DataTable>(ht.SendAsync(req).GetAwaiter().GetResult().Content.ReadAsStringAsync().GetAwaiter().GetResult());
                 WaitMessage.Hide();
@@ -336,25 +335,25 @@ namespace Tools
             WaitMessage.Show("در حال ارتباط با بندر...");
             try
             {
-                var i = new StringBuilder(1000);
-                i.Append("[\r\n");
+                var body = new StringBuilder(1000);
+                body.Append("[\r\n");
                 {
                          // The body is a one-element array naming the address by the four keys it
                          // was sent with. A null argument throws and ends in the catch.
-                         i.Append("{ \r\n \"goId\": \"" + JsonText(goId.ToString()));
-                            i.Append("\", \r\n \"hamlCode\": \"" + JsonText(hamlCode.Trim()));
-                        i.Append("\", \r\n \"companyCode\": \"" + JsonText(coCode.Trim()));
-                        i.Append("\",\r\n \"havCode\": \"" + JsonText(havCode));
-                        i.Append("\"\r\n }");
+                         body.Append("{ \r\n \"goId\": \"" + JsonText(goId.ToString()));
+                            body.Append("\", \r\n \"hamlCode\": \"" + JsonText(hamlCode.Trim()));
+                        body.Append("\", \r\n \"companyCode\": \"" + JsonText(coCode.Trim()));
+                        body.Append("\",\r\n \"havCode\": \"" + JsonText(havCode));
+                        body.Append("\"\r\n }");
                     }
-                i.Append("\r\n]");
+                body.Append("\r\n]");
 
                 HttpClient ht = new HttpClient();
                 var req = new HttpRequestMessage(HttpMethod.Post, settingTools.Settings.Default.BandarAddress + "/services/AddressService/api/Address/delete");
                 req.Headers.Add("accept", "text/plain");
                 req.Headers.Add("AuthUser", AuthUser);
                 req.Headers.Add("AuthenticationX365", Authentication);
-                var content = new StringContent(i.ToString(), null, "application/json");
+                var content = new StringContent(body.ToString(), null, "application/json");
                 req.Content = content;
                 var t = JsonConvert.DeserializeObject<DataTable>(ht.SendAsync(req).GetAwaiter().GetResult().Content.ReadAsStringAsync().GetAwaiter().GetResult());
                 WaitMessage.Hide();
