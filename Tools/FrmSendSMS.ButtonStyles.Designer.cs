@@ -2,7 +2,7 @@ namespace Tools
 {
     partial class FrmSendSMS
     {
-        private void InitializeComponentPart2()
+        private void InitializeButtonStyles()
         {
             this.BasePalette.ButtonStyles.ButtonCommon.StateCheckedTracking.Content.ShortText.Trim = ComponentFactory.Krypton.Toolkit.PaletteTextTrim.Inherit;
             this.BasePalette.ButtonStyles.ButtonCommon.StateCommon.Back.ImageStyle = ComponentFactory.Krypton.Toolkit.PaletteImageStyle.Inherit;

@@ -12,7 +12,7 @@ namespace Tools
 
         //this method overcomes the OutOfMemoryException (windows error) when
         //InitializeComponents of design form is invoked in method LoadFormDesign
-        private void InitializeComponentPart4()
+        private void InitializeContextMenuAndControlStyles()
         {
             this.BasePalette.ButtonStyles.ButtonStandalone.StateCheckedNormal.Content.ShortText.Trim = ComponentFactory.Krypton.Toolkit.PaletteTextTrim.Inherit;
             //

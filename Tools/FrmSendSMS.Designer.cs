@@ -382,15 +382,15 @@ namespace Tools
             base.BasePalette.ButtonStyles.ButtonCommon.StateCheckedTracking.Content.LongText.ImageStyle = ComponentFactory.Krypton.Toolkit.PaletteImageStyle.Inherit;
             base.BasePalette.ButtonStyles.ButtonCommon.StateCheckedTracking.Content.LongText.Trim = ComponentFactory.Krypton.Toolkit.PaletteTextTrim.Inherit;
             base.BasePalette.ButtonStyles.ButtonCommon.StateCheckedTracking.Content.ShortText.ImageStyle = ComponentFactory.Krypton.Toolkit.PaletteImageStyle.Inherit;
-            InitializeComponentPart2();
-            InitializeComponentPart3();
-            InitializeComponentPart4();
-            InitializeComponentPart5();
-            InitializeComponentPart6();
-            InitializeComponentPart7();
-            InitializeComponentPart8();
-            InitializeComponentPart9();
-            InitializeComponentPart10();
+            InitializeButtonStyles();
+            InitializeInputAndNavigatorButtonStyles();
+            InitializeContextMenuAndControlStyles();
+            InitializeGridStyles();
+            InitializeHeaderAndInputStyles();
+            InitializeLabelStyles();
+            InitializeRibbonStyles();
+            InitializeTabStyles();
+            InitializeControls();
         }
 
         /// <summary>
@@ -414,7 +414,7 @@ namespace Tools
         /// <summary>
         /// The controls' properties and layout, the grid's binding and the event hookups.
         /// </summary>
-        private void InitializeComponentPart10()
+        private void InitializeControls()
         {
             // 
             // panel1

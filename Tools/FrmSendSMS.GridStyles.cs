@@ -11,7 +11,7 @@ namespace Tools
         /// Everything inherits except the list-style background of the Custom1, List and Sheet
         /// grids.
         /// </summary>
-        private void InitializeComponentPart5()
+        private void InitializeGridStyles()
         {
             this.BasePalette.GridStyles.GridCommon.StateNormal.DataCell.Content.ImageStyle = PaletteImageStyle.Inherit;
             this.BasePalette.GridStyles.GridCommon.StateNormal.DataCell.Content.Trim = PaletteTextTrim.Inherit;

@@ -5,7 +5,7 @@ namespace Tools
 {
     partial class FrmSendSMS
     {
-        private void InitializeComponentPart6()
+        private void InitializeHeaderAndInputStyles()
         {
             this.BasePalette.HeaderStyles.HeaderCommon.StateDisabled.Content.Image.Effect = ComponentFactory.Krypton.Toolkit.PaletteImageEffect.Inherit;
             this.BasePalette.HeaderStyles.HeaderCommon.StateDisabled.Content.LongText.ImageStyle = ComponentFactory.Krypton.Toolkit.PaletteImageStyle.Inherit;

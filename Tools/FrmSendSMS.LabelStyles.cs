@@ -19,7 +19,7 @@ namespace Tools
         /// Sets BasePalette label, panel and ribbon values; every ribbon colour here is
         /// Color.Empty, so none is set explicitly.
         /// </summary>
-        private void InitializeComponentPart7()
+        private void InitializeLabelStyles()
         {
             this.BasePalette.LabelStyles.LabelCustom1.OverridePressed.LongText.Trim = ((ComponentFactory.Krypton.Toolkit.PaletteTextTrim)(-1));
             this.BasePalette.LabelStyles.LabelCustom1.OverridePressed.ShortText.ImageStyle = ((ComponentFactory.Krypton.Toolkit.PaletteImageStyle)(0));

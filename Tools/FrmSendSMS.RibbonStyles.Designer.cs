@@ -1,6 +1,6 @@
 namespace Tools {
 	partial class FrmSendSMS {
-		private void InitializeComponentPart8() {
+		private void InitializeRibbonStyles() {
 
 			this.BasePalette.Ribbon.RibbonAppMenuInner.BackColor1 = System.Drawing.Color.Empty;
 			this.BasePalette.Ribbon.RibbonAppMenuInner.BackColor2 = System.Drawing.Color.Empty;

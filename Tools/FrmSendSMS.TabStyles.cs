@@ -10,11 +10,11 @@ namespace Tools
 {
     public partial class FrmSendSMS : BaseFormKryp
     {
-        #region InitializeComponentPart9
+        #region InitializeTabStyles
         /// <summary>
         /// Every value set here is Inherit, so the parent palette decides appearance.
         /// </summary>
-        private void InitializeComponentPart9()
+        private void InitializeTabStyles()
         {
             base.BasePalette.TabStyles.TabCommon.StateTracking.Content.ShortText.ImageStyle = PaletteImageStyle.Inherit;
             base.BasePalette.TabStyles.TabCommon.StateTracking.Content.ShortText.Trim = PaletteTextTrim.Inherit;

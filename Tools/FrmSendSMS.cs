@@ -137,7 +137,7 @@ namespace Tools
         /// Sets every listed button style and state value to Inherit, so each uses the palette's
         /// inherited look.
         /// </summary>
-        private void InitializeComponentPart3()
+        private void InitializeInputAndNavigatorButtonStyles()
         {
             this.BasePalette.ButtonStyles.ButtonForm.StateTracking.Content.ShortText.ImageStyle = global::ComponentFactory.Krypton.Toolkit.PaletteImageStyle.Inherit;
             this.BasePalette.ButtonStyles.ButtonForm.StateTracking.Content.ShortText.Trim = global::ComponentFactory.Krypton.Toolkit.PaletteTextTrim.Inherit;
